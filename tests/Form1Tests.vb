@@ -32,6 +32,7 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub LoadListsThePathsOfTheCommandLine()
+        ' Load lists the test host's own command line here.
         Dim args = Environment.GetCommandLineArgs()
         Dim expected = "Setzt die Datumswerte selektierter Dateien" + vbCrLf + "Es wurden keine Dateien übergeben" + vbCrLf + "Bitte Dateien per Drag&Drop zur Anwendung ziehen"
         If args.Length > 1 Then expected = String.Concat(args.Skip(1).Select(Function(a) a + vbCrLf))

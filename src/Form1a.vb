@@ -59,7 +59,7 @@ Public Class Form1a
                     System.IO.Directory.SetLastWriteTime(files(i), newdate)
                     TextBox1.Text = TextBox1.Text + "Datei " + files(i) + " geändert" + vbCrLf
                 Catch ex As Exception
-                    TextBox1.Text = TextBox1.Text + "*** Warnung: Der Prozess kann nicht auf die Datei " + vbCrLf + files(i) + vbCrLf + "zugreifen, da sie verwendet wird." + vbCrLf
+                    TextBox1.Text = TextBox1.Text + "*** Warnung: Der Prozess kann nicht auf die Datei " + vbCrLf + files(i) + vbCrLf + "zugreifen: " + ex.Message + vbCrLf
                 End Try
             Next
             TextBox1.Text = TextBox1.Text + vbCrLf + "Datumswerte neu gesetzt" + vbCrLf

@@ -49,6 +49,7 @@ Public Class Form1Tests
         DirectCast(ControlNamed("DateTimePicker1"), DateTimePicker).Value = New Date(2003, 4, 5, 16, 17, 18)
         ControlNamed("TextBox1").Text = ""
         GivePaths(file1, missing, file2, subfolder)
+        Dim reason = Assert.ThrowsAny(Of Exception)(Sub() Directory.SetCreationTime(missing, Date.Now)).Message
 
         DirectCast(ControlNamed("ButtonSet"), Button).PerformClick()
 
@@ -58,7 +59,7 @@ Public Class Form1Tests
             Assert.Equal(New Date(2003, 4, 5), Directory.GetLastAccessTime(changed))
         Next
         Assert.Equal("Datei " + file1 + " geändert" + vbCrLf +
-                     "*** Warnung: Der Prozess kann nicht auf die Datei " + vbCrLf + missing + vbCrLf + "zugreifen, da sie verwendet wird." + vbCrLf +
+                     "*** Warnung: Der Prozess kann nicht auf die Datei " + vbCrLf + missing + vbCrLf + "zugreifen: " + reason + vbCrLf +
                      "Datei " + file2 + " geändert" + vbCrLf +
                      "Datei " + subfolder + " geändert" + vbCrLf +
                      vbCrLf + "Datumswerte neu gesetzt" + vbCrLf, ControlNamed("TextBox1").Text)
